@@ -1,0 +1,48 @@
+Imports System.Reflection
+
+''' <summary>
+''' Drives the program's shared default screens the way a user does: raises the protected event
+''' methods (click, key press, timer tick) and closes every screen between tests.
+''' </summary>
+Module Screens
+    Public ReadOnly Property Forms As Global.ProjectTyping.My.MyProject.MyForms
+        Get
+            Return Global.ProjectTyping.My.MyProject.Forms
+        End Get
+    End Property
+
+    Public Sub Raise(ByVal target As Object, ByVal method As String, ByVal ParamArray args As Object())
+        target.GetType().GetMethod(method, BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(target, args)
+    End Sub
+
+    Public Sub Click(ByVal target As Control)
+        Raise(target, "OnClick", EventArgs.Empty)
+    End Sub
+
+    Public Sub Tick(ByVal timer As Timer)
+        Raise(timer, "OnTick", EventArgs.Empty)
+    End Sub
+
+    ''' <summary>Types each character of keys into target as key presses.</summary>
+    Public Sub Type(ByVal target As Control, ByVal keys As String)
+        For Each c As Char In keys
+            Raise(target, "OnKeyPress", New KeyPressEventArgs(c))
+        Next
+    End Sub
+
+    ''' <summary>Disposes every default screen, so the next test starts from new instances.</summary>
+    Public Sub CloseAll()
+        For Each field As FieldInfo In Forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
+            Dim screen As Form = TryCast(field.GetValue(Forms), Form)
+            If screen IsNot Nothing AndAlso Not screen.IsDisposed Then screen.Dispose()
+        Next
+    End Sub
+End Module
+
+''' <summary>Each test starts with the main window open and the main menu inside it.</summary>
+Public MustInherit Class ScreenTest
+    Protected Sub New()
+        CloseAll()
+        Forms.Background.Show()
+    End Sub
+End Class
