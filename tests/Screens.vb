@@ -30,6 +30,30 @@ Module Screens
         Next
     End Sub
 
+    ''' <summary>Handles window events until done says so, for at most five seconds.</summary>
+    Public Sub Pump(ByVal done As Func(Of Boolean))
+        Dim until As Date = Now.AddSeconds(5)
+        Do Until done() Or Now > until
+            Application.DoEvents()
+            Threading.Thread.Sleep(20)
+        Loop
+    End Sub
+
+    ''' <summary>The keys that give text through converttolao, one key a character.</summary>
+    Public Function KeysFor(ByVal text As String) As String
+        Dim keys As String = ""
+        For Each c As Char In text
+            Dim code As Integer = 32
+            Do
+                converttolao(code)
+                code += 1
+            Loop Until phasalao = c Or code > 126
+            If phasalao <> c Then Throw New ArgumentException("No key gives " & c)
+            keys &= ChrW(code - 1)
+        Next
+        Return keys
+    End Function
+
     ''' <summary>Disposes every default screen, so the next test starts from new instances.</summary>
     Public Sub CloseAll()
         For Each field As FieldInfo In Forms.GetType().GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic)
