@@ -162,11 +162,11 @@ Public Class lesson
             ' string.
             If phasalao = str(i) Then
                 newFont = New Font(RichTextBox1.Font, FontStyle.Regular)
-                ' Find selects the matching character and returns its index. Because str was
-                ' copied from this box and the search starts at i, the index is i itself.
-                ' Assigning it to SelectionStart keeps that one-character selection, so
-                ' SelectionColor colours only str(i).
-                RichTextBox1.SelectionStart = RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase)
+                ' Find returns the index of the matching character. Because str was copied from
+                ' this box and the search starts at i, the index is i itself. Selecting one
+                ' character there (Mono's Find selects nothing) makes SelectionColor colour only
+                ' str(i).
+                RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
                 RichTextBox1.SelectionColor = Color.Blue 'ຖາ້ຕອບຖກຸ'
                 i = i + 1
                 RichTextBox1.DeselectAll()
@@ -176,7 +176,7 @@ Public Class lesson
                 If str(i) = " " Then
                     spacefail()
                 End If
-                RichTextBox1.SelectionStart = RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase)
+                RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
                 RichTextBox1.SelectionColor = Color.Red 'ຖາ້ຕອບຜິດ'
                 ' A mistake still uses up the character. i only moves forward, so a red character
                 ' stays red and is never retyped.
@@ -193,7 +193,7 @@ Public Class lesson
         ' A colour does not show on a blank, so a missed space is underlined instead. The font is
         ' built from the box's own font so the size and face stay the same.
         newFont = New Font(RichTextBox1.Font, FontStyle.Underline)
-        RichTextBox1.SelectionStart = RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase)
+        RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
         RichTextBox1.SelectionFont = newFont
     End Sub
     Public Sub kbcolor(ByVal findkblao As Char) 'ທີ່ເປັນໃຊ້ໃນການໄຮໄລຕຄີຂອງຄາຣັກ'
@@ -679,9 +679,9 @@ Public Class lesson
         ' expected.
         ttt = str(i) + str(i + 1)
         If getstring = ttt Then
-            RichTextBox1.SelectionStart = RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase)
+            RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Blue
-            RichTextBox1.SelectionStart = RichTextBox1.Find(str(i + 1), i + 1, str.Length, RichTextBoxFinds.MatchCase)
+            RichTextBox1.Select(RichTextBox1.Find(str(i + 1), i + 1, str.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Blue
             ' Both characters are consumed whether or not they matched, the same rule textcolor
             ' follows for one character.
@@ -689,9 +689,9 @@ Public Class lesson
             RichTextBox1.DeselectAll()
         Else
             playsound("phimphit.wav")
-            RichTextBox1.SelectionStart = RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase)
+            RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Red
-            RichTextBox1.SelectionStart = RichTextBox1.Find(str(i + 1), i + 1, str.Length, RichTextBoxFinds.MatchCase)
+            RichTextBox1.Select(RichTextBox1.Find(str(i + 1), i + 1, str.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Red
             i = i + 2
             RichTextBox1.DeselectAll()
@@ -752,11 +752,11 @@ Public Class lesson
         ' this branch again, recolours the same character and shows FinishLesson again.
         If i = str.Length() - 1 Then
             If phasalao = str(i) Then
-                RichTextBox1.SelectionStart = RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase)
+                RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
                 RichTextBox1.SelectionColor = Color.Blue 'ຖາ້ຕອບຖກຸ'
                 RichTextBox1.DeselectAll()
             Else
-                RichTextBox1.SelectionStart = RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase)
+                RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
                 RichTextBox1.SelectionColor = Color.Red 'ຖາ້ຕອບຜິດ'
                 RichTextBox1.DeselectAll()
                 playsound("phimphit.wav")
