@@ -169,11 +169,11 @@ Public Class game_car
         GameOver.Show()
     End Sub
     Public Sub body(ByVal b As Integer)
-        Panelbody.BackgroundImage = Image.FromFile("gamecar\" & b & ".jpg")
+        Panelbody.BackgroundImage = Image.FromFile(IO.Path.Combine("gamecar", b & ".jpg"))
     End Sub
     Public Sub defaultbody()
-        Panelbody.BackgroundImage = Image.FromFile("gamecar\0.jpg")
-        picturebody.BackgroundImage = Image.FromFile("gamecar\body.gif")
+        Panelbody.BackgroundImage = Image.FromFile(IO.Path.Combine("gamecar", "0.jpg"))
+        picturebody.BackgroundImage = Image.FromFile(IO.Path.Combine("gamecar", "body.gif"))
     End Sub
 
     Public Sub gamefinish()

@@ -149,7 +149,7 @@ Public Class game_sea
                     RichTextBox1.SelectionFont = lbstring2
                     ' Searching from i onward colours this position rather than an earlier copy of
                     ' the same character.
-                    RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase)
+                    RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
                     RichTextBox1.SelectionColor = Color.Blue
                     RichTextBox1.DeselectAll()
 
@@ -172,7 +172,7 @@ Public Class game_sea
                     If mystring(i) = " " Then
                         Call spacefalse()
                     End If
-                    RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase)
+                    RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
                     RichTextBox1.SelectionColor = Color.Red
                     RichTextBox1.DeselectAll()
                 End If
@@ -190,7 +190,7 @@ Public Class game_sea
     End Sub
     Public Sub spacefalse()
         Dim lbstring As New Font(RichTextBox1.Font, FontStyle.Underline)
-        RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase)
+        RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
         RichTextBox1.SelectionFont = lbstring
     End Sub
     Public Sub changetextcolor()
@@ -198,7 +198,7 @@ Public Class game_sea
             If phasalao = mystring(i) Then
                 Dim lbstring As New Font(RichTextBox1.Font, FontStyle.Regular)
 
-                RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase)
+                RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
                 RichTextBox1.SelectionColor = Color.Blue
                 RichTextBox1.DeselectAll()
                 i += 1
@@ -209,7 +209,7 @@ Public Class game_sea
                 If mystring(i) = " " Then
                     Call spacefalse()
                 End If
-                RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase)
+                RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
                 RichTextBox1.SelectionColor = Color.Red
                 RichTextBox1.DeselectAll()
             End If
@@ -220,10 +220,10 @@ Public Class game_sea
         Dim spacialstring As String = mystring(i) & mystring(i + 1)
         If getstring = spacialstring Then
 
-            RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase)
+            RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Blue
 
-            RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i + 1), i + 1, mystring.Length, RichTextBoxFinds.MatchCase)
+            RichTextBox1.Select(RichTextBox1.Find(mystring(i + 1), i + 1, mystring.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Blue
             RichTextBox1.DeselectAll()
             i += 2
@@ -231,10 +231,10 @@ Public Class game_sea
             playsound("phimphit.wav")
             typed_gm += 1
             Call decreasepixel(2)
-            RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase)
+            RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Red
 
-            RichTextBox1.SelectionStart = RichTextBox1.Find(mystring(i + 1), i + 1, mystring.Length, RichTextBoxFinds.MatchCase)
+            RichTextBox1.Select(RichTextBox1.Find(mystring(i + 1), i + 1, mystring.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Red
             RichTextBox1.DeselectAll()
         End If

@@ -67,6 +67,7 @@ End Module
 Public MustInherit Class ScreenTest
     Protected Sub New()
         CloseAll()
+        formwork = Nothing
         Forms.Background.Show()
     End Sub
 End Class
