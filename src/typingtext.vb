@@ -40,7 +40,7 @@ Public Class typingtext
         ' spacialtestchar does; it needs two characters still to come.
         If phasalao.Length() = 2 And i <= str.Length() - 2 Then
             checkchar(phasalao, 2)
-        ElseIf phasalao.Length() >= 1 Then
+        Else
             checkchar(phasalao, 1)
         End If
         If i > str.Length() - 1 Then
