@@ -91,6 +91,17 @@ Public Class TypingTestTests
     End Sub
 
     <Fact>
+    Public Sub ClosingTheMainWindowPausesTheTestAndCancelResumesIt()
+        Dim test As typingtext = StartTest(Forms.MenuTypingText.ListBox1, 0, Forms.MenuTypingText.CheckBox1)
+        Forms.Background.Close()
+        Assert.False(test.Enabled)
+        Assert.False(test.Timer1.Enabled)
+        Click(Forms.MessageExit.Button2)
+        Assert.True(test.Enabled)
+        Assert.True(test.Timer1.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub TheMenuShowsTheLengthOfTheChosenText()
         Click(Forms.Form1.lbtypetext)
         Forms.MenuTypingText.ListBox3.SelectedIndex = 4
