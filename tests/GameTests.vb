@@ -138,21 +138,15 @@ Public Class GameTests
     Public Sub MinimisingPausesARunningGameOnly()
         OpenGame(Function() Forms.menugame.Label1)
         Dim kob As game_kob = Forms.game_kob
-        Forms.Background.WindowState = FormWindowState.Minimized
-        Pump(Function() Not kob.Enabled)
+        Minimise(Function() Not kob.Enabled)
         Assert.False(kob.Enabled)
-        Forms.Background.WindowState = FormWindowState.Maximized
-        Pump(Function() Forms.Background.WindowState <> FormWindowState.Minimized)
-        Raise(Forms.Background, "OnResize", EventArgs.Empty)
+        Restore()
         Assert.True(kob.Enabled)
         Assert.False(kob.Timer1.Enabled)
         Click(kob.Button1)
-        Forms.Background.WindowState = FormWindowState.Minimized
-        Pump(Function() Not kob.Timer1.Enabled)
+        Minimise(Function() Not kob.Timer1.Enabled)
         Assert.False(kob.Timer1.Enabled)
-        Forms.Background.WindowState = FormWindowState.Maximized
-        Pump(Function() Forms.Background.WindowState <> FormWindowState.Minimized)
-        Raise(Forms.Background, "OnResize", EventArgs.Empty)
+        Restore()
         Assert.True(kob.Timer1.Enabled)
     End Sub
 End Class

@@ -28,11 +28,6 @@ Public Class LessonTests
         Return Forms.lesson
     End Function
 
-    Private Function ColorAt(ByVal box As RichTextBox, ByVal index As Integer) As Color
-        box.Select(index, 1)
-        Return box.SelectionColor
-    End Function
-
     <Fact>
     Public Sub EveryLessonOpensItsDrillAndThenItsText()
         For Each code As String In codes

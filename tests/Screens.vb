@@ -39,6 +39,24 @@ Module Screens
         Loop
     End Sub
 
+    ''' <summary>Minimises the main window and waits until done says so.</summary>
+    Public Sub Minimise(ByVal done As Func(Of Boolean))
+        Forms.Background.WindowState = FormWindowState.Minimized
+        Pump(done)
+    End Sub
+
+    ''' <summary>Brings the main window back. Mono raises no Resize for it here, so this raises it.</summary>
+    Public Sub Restore()
+        Forms.Background.WindowState = FormWindowState.Maximized
+        Pump(Function() Forms.Background.WindowState <> FormWindowState.Minimized)
+        Raise(Forms.Background, "OnResize", EventArgs.Empty)
+    End Sub
+
+    Public Function ColorAt(ByVal box As RichTextBox, ByVal index As Integer) As Color
+        box.Select(index, 1)
+        Return box.SelectionColor
+    End Function
+
     ''' <summary>The keys that give text through converttolao, one key a character.</summary>
     Public Function KeysFor(ByVal text As String) As String
         Dim keys As String = ""

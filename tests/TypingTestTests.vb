@@ -10,11 +10,6 @@ Public Class TypingTestTests
         Return Forms.typingtext
     End Function
 
-    Private Function ColorAt(ByVal box As RichTextBox, ByVal index As Integer) As Color
-        box.Select(index, 1)
-        Return box.SelectionColor
-    End Function
-
     <Fact>
     Public Sub TypingTheWholeTextShowsTheSpeedAndOkGoesBackToTheMenu()
         Dim test As typingtext = StartTest(Forms.MenuTypingText.ListBox2, 1, Forms.MenuTypingText.CheckBox1)
@@ -78,13 +73,9 @@ Public Class TypingTestTests
     <Fact>
     Public Sub MinimisingStopsTheCountdownAndRestoringResumesIt()
         Dim test As typingtext = StartTest(Forms.MenuTypingText.ListBox1, 0, Forms.MenuTypingText.CheckBox1)
-        Forms.Background.WindowState = FormWindowState.Minimized
-        Pump(Function() Not test.Timer1.Enabled)
+        Minimise(Function() Not test.Timer1.Enabled)
         Assert.False(test.Timer1.Enabled)
-        ' Mono raises no Resize when a window comes back here, so the test raises it.
-        Forms.Background.WindowState = FormWindowState.Maximized
-        Pump(Function() Forms.Background.WindowState <> FormWindowState.Minimized)
-        Raise(Forms.Background, "OnResize", EventArgs.Empty)
+        Restore()
         Tick(test.Timer2)
         Assert.False(test.Timer2.Enabled)
         Assert.True(test.Timer1.Enabled)
