@@ -61,12 +61,10 @@ Public Class GameTests
         Assert.Equal("1", sea.labelscore.Text)
         Assert.Equal(20, sea.lbdistance.Width)
         Assert.Contains(sea.RichTextBox1.Text, sentences)
-        sea.RichTextBox1.Select(0, 1)
-        Assert.NotEqual(Color.Blue, sea.RichTextBox1.SelectionColor)
+        Assert.NotEqual(Color.Blue, ColorAt(sea.RichTextBox1, 0))
         Type(sea.TextBox1, WrongKey)
         Assert.Equal(19, sea.lbdistance.Width)
-        sea.RichTextBox1.Select(0, 1)
-        Assert.Equal(Color.Red, sea.RichTextBox1.SelectionColor)
+        Assert.Equal(Color.Red, ColorAt(sea.RichTextBox1, 0))
         Do Until Forms.MsgFinishGame.Visible
             Type(sea.TextBox1, KeysFor(sea.RichTextBox1.Text.Substring(sea.RichTextBox1.SelectionStart)))
         Loop
