@@ -229,4 +229,10 @@ Public Class game_car
         menugame.MdiParent = Background
         menugame.Show()
     End Sub
+    Private Sub btintroduce_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btintroduce.Click
+        Me.Dispose()
+        gethelp = "game_car"
+        introduction.MdiParent = Background
+        introduction.Show()
+    End Sub
 End Class

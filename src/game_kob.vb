@@ -95,6 +95,12 @@ Public Class game_kob
         menugame.MdiParent = Background
         menugame.Show()
     End Sub
+    Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
+        Dispose()
+        gethelp = "game_kob"
+        introduction.MdiParent = Background
+        introduction.Show()
+    End Sub
     Sub initial_game()
         lbkobtai.Text = ""
         lbscore.Text = ""

@@ -129,6 +129,12 @@ Public Class game_sea
         menugame.MdiParent = Background
         menugame.Show()
     End Sub
+    Private Sub btseaintro_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btseaintro.Click
+        Me.Dispose()
+        gethelp = "game_sea"
+        introduction.MdiParent = Background
+        introduction.Show()
+    End Sub
     Private Sub btstart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btstart.Click
         sea_boolean = True
         Call initialstate()

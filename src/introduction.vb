@@ -29,9 +29,11 @@ Public Class introduction
             Case Is = "typing"
                 Call typing_help()
             Case Is = "game_car"
+                Call car_help()
             Case Is = "game_kob"
                 Call kob_help()
             Case Is = "game_sea"
+                Call sea_help()
 
         End Select
 

@@ -147,4 +147,22 @@ Public Class GameTests
         Restore()
         Assert.True(kob.Timer1.Enabled)
     End Sub
+
+    <Fact>
+    Public Sub EachGamesHelpButtonOpensThatGamesTopic()
+        Dim labels As Func(Of Label)() = {Function() Forms.menugame.Label1, Function() Forms.menugame.Label2, Function() Forms.menugame.Label3}
+        Dim buttons As Func(Of Button)() = {Function() Forms.game_kob.Button3, Function() Forms.game_car.btintroduce, Function() Forms.game_sea.btseaintro}
+        Dim topics As String() = {"kob", "car", "ship"}
+        For game As Integer = 0 To 2
+            OpenGame(labels(game))
+            Dim help As Button = buttons(game)()
+            Dim screen As Form = help.FindForm()
+            Click(help)
+            Assert.True(screen.IsDisposed)
+            Assert.True(Forms.introduction.Visible)
+            Assert.Same(Forms.Background, Forms.introduction.MdiParent)
+            Assert.Equal(IO.File.ReadAllText("introduction\" & topics(game) & ".txt"), Forms.introduction.RichTextBox1.Text)
+            Click(Forms.introduction.Lbindex)
+        Next
+    End Sub
 End Class
