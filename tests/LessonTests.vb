@@ -39,8 +39,7 @@ Public Class LessonTests
             Click(drill.lbnextlesson)
             Assert.True(Forms.lesson.Visible)
             Assert.Equal(IO.File.ReadAllText("lessonstep2\lesson" & FileName(code) & ".txt"), Forms.lesson.RichTextBox1.Text)
-            CloseAll()
-            Forms.Background.Show()
+            StartAgain()
         Next
     End Sub
 
@@ -94,8 +93,7 @@ Public Class LessonTests
         Assert.Equal(Color.CornflowerBlue, Forms.Menutyping.lb3.BackColor)
         Assert.Equal(Color.YellowGreen, Forms.Menutyping.lb2.BackColor)
         Assert.True(Forms.Background.Enabled)
-        CloseAll()
-        Forms.Background.Show()
+        StartAgain()
         OpenText("4.7")
         Type(Forms.lesson.RichTextBox1, KeysFor(Forms.lesson.RichTextBox1.Text))
         Click(Forms.FinishLesson.Button1)

@@ -84,6 +84,11 @@ End Module
 ''' <summary>Each test starts with the main window open and the main menu inside it.</summary>
 Public MustInherit Class ScreenTest
     Protected Sub New()
+        StartAgain()
+    End Sub
+
+    ''' <summary>Closes every screen and opens the main window with the main menu again.</summary>
+    Protected Sub StartAgain()
         CloseAll()
         formwork = Nothing
         Forms.Background.Show()

@@ -26,9 +26,9 @@ Public Class MainMenuTests
     <Fact>
     Public Sub EachEntryOpensItsScreenInsideBackground()
         AssertOpens(Forms.Form1.lblesson, Function() Forms.Menutyping, "menutyping")
-        CloseAll() : Forms.Background.Show()
+        StartAgain()
         AssertOpens(Forms.Form1.lbgame, Function() Forms.menugame, "menugame")
-        CloseAll() : Forms.Background.Show()
+        StartAgain()
         AssertOpens(Forms.Form1.lbteamwork, Function() Forms.myteam, "form1")
         Assert.EndsWith("myteam.dll", Forms.myteam.AxShockwaveFlash1.Movie)
     End Sub
