@@ -74,7 +74,7 @@ Public Class game_sea
 
         typed_gm = 0
         myscore = 0
-        allmissing = 1
+        allmissing = 0
         i = 0
         x = 1
         distance = 680
@@ -87,7 +87,7 @@ Public Class game_sea
         Timer1.Enabled = False
         btstart.Enabled = True
 
-        allmissing = 1
+        allmissing = 0
         myscore = 0
         i = 0
         x = 1
@@ -181,6 +181,7 @@ Public Class game_sea
                     RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
                     RichTextBox1.SelectionColor = Color.Red
                     RichTextBox1.DeselectAll()
+                    Exit Sub
                 End If
             End If
 

@@ -78,17 +78,35 @@ Public Class GameTests
     Public Sub ShipHitThreeTimesByTheRockIsGameOver()
         OpenGame(Function() Forms.menugame.Label3)
         Dim sea As game_sea = Forms.game_sea
+        For game As Integer = 1 To 2
+            Click(sea.btstart)
+            Dim hits As Integer = 0
+            Do While sea.Timer1.Enabled
+                Dim before As Integer = sea.panel2.Left
+                Tick(sea.Timer1)
+                If sea.panel2.Left > before Then hits += 1
+            Loop
+            Assert.Equal(2, hits)
+            Assert.Equal("ພິມບໍ່ສຳເລັດ,ບໍ່ໃຫ້ກ້ອນຫີນຕຳເຮືອເຖິງ3ຄັ້ງ", Forms.GameOver.Label1.Text)
+            Click(Forms.GameOver.Button1)
+            Assert.Equal("", sea.labelscore.Text)
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ShipMistakeOnTheLastCharacterCountsOnce()
+        OpenGame(Function() Forms.menugame.Label3)
+        Dim sea As game_sea = Forms.game_sea
         Click(sea.btstart)
-        Dim hits As Integer = 0
-        Do While sea.Timer1.Enabled
-            Dim before As Integer = sea.panel2.Left
-            Tick(sea.Timer1)
-            If sea.panel2.Left > before Then hits += 1
-        Loop
-        Assert.Equal(2, hits)
-        Assert.Equal("ພິມບໍ່ສຳເລັດ,ບໍ່ໃຫ້ກ້ອນຫີນຕຳເຮືອເຖິງ3ຄັ້ງ", Forms.GameOver.Label1.Text)
-        Click(Forms.GameOver.Button1)
-        Assert.Equal("", sea.labelscore.Text)
+        Dim sentence As String = sea.RichTextBox1.Text
+        Type(sea.TextBox1, KeysFor(sentence.Substring(0, sentence.Length - 1)))
+        Dim mistakes As Integer = typed_gm
+        Type(sea.TextBox1, WrongKey)
+        Assert.Equal(mistakes + 1, typed_gm)
+        Type(sea.TextBox1, "A")
+        Assert.Equal(mistakes + 2, typed_gm)
+        Type(sea.TextBox1, KeysFor(sentence.Substring(sentence.Length - 1)))
+        Assert.Equal("1", sea.labelscore.Text)
     End Sub
 
     <Fact>
