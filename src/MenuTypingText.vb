@@ -241,6 +241,7 @@ Public Class MenuTypingText
                 myexample = fr.ReadToEnd
                 n_lenght_text = myexample.Length()
         End Select
+        fr?.Close()
         Return n_lenght_text
     End Function
 

@@ -27,13 +27,13 @@ Public Class game_car
     Public Sub randomstring()
         cartext = "ກແຂຶຄືງ$ຈ)ສ(ຊັຍເດ້ຕ່ຖ!ທ?ນ%ບົປໄຜຳຝະພາຟິມີຢຽລ-ວ/ຫຼ1ກູ2ຂຸ3ໂ4ຄ5ງ6ອໍ7ຮ8ຣໜ9ໝໆ"
         Dim rd As New Random
-        Dim begin As String = strbegin(rd.Next(0, strbegin.Length - 1))
-        Dim txtstr As String = cartext(rd.Next(0, cartext.Length - 1))
+        Dim begin As String = strbegin(rd.Next(0, strbegin.Length))
+        Dim txtstr As String = cartext(rd.Next(0, cartext.Length))
         For x As Integer = 0 To strbegin.Length - 2
-            begin += strbegin(rd.Next(0, strbegin.Length - 1))
+            begin += strbegin(rd.Next(0, strbegin.Length))
         Next
         For i As Integer = 0 To cartext.Length - 2
-            txtstr += cartext(rd.Next(0, cartext.Length - 1))
+            txtstr += cartext(rd.Next(0, cartext.Length))
         Next
         cartext = ""
         cartext = begin + txtstr
@@ -169,6 +169,7 @@ Public Class game_car
         GameOver.Show()
     End Sub
     Public Sub body(ByVal b As Integer)
+        Panelbody.BackgroundImage.Dispose()
         Panelbody.BackgroundImage = Image.FromFile(IO.Path.Combine("gamecar", b & ".jpg"))
     End Sub
     Public Sub defaultbody()
@@ -182,6 +183,7 @@ Public Class game_car
         Timer1.Enabled = False
         btstart.Enabled = True
         score = 0
+        blood = 0
         second = 60
         minute = 4
         Panel3.Hide()

@@ -245,10 +245,11 @@ Public Class game_kob
 
     Private Sub snake_time_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles snake_time.Tick
         snktime += 1
-        ' snktime reaches 1 on the first tick, so the pause lasts one 1000 ms interval.
+        ' snktime reaches 1 on the first tick, so the pause lasts one 1000 ms interval. The game
+        ' timer comes back only if the timeout did not end the game.
         If snktime = 1 Then
             snktime = 0
-            Timer1.Enabled = True
+            Timer1.Enabled = kob_boolean
             TextBox1.Enabled = True
             TextBox1.Focus()
             snake_time.Enabled = False

@@ -32,6 +32,7 @@ Public Class game_sea
         Dim sr As StreamReader = New StreamReader("gameship\sentences.txt")
 
         line = sr.ReadLine()
+        sr.Close()
         Dim words() As String = line.Split(",")
 
         ' Only the last r drawn in this loop is used. The range 0 to 123 needs at least 124
@@ -149,8 +150,9 @@ Public Class game_sea
         ' Keys are ignored before Start and after the game ends or finishes.
         If sea_boolean = True Then
             Call MainFunction.converttolao(Asc(e.KeyChar))
-            If i = mystring.Length - 1 Then
-                If phasalao = mystring(i) Then
+            ' A pair such as "ໍ່" typed as one key can also end the sentence.
+            If i = mystring.Length - 1 Or phasalao = mystring.Substring(i) Then
+                If phasalao = mystring.Substring(i) Then
                     Dim lbstring2 As New Font(RichTextBox1.Font, FontStyle.Regular)
                     RichTextBox1.SelectionFont = lbstring2
                     ' Searching from i onward colours this position rather than an earlier copy of

@@ -135,6 +135,7 @@ Public Class introduction
         Dim strhelp As String
 
         strhelp = txtstream.ReadToEnd
+        txtstream.Close()
 
         RichTextBox1.Text = strhelp
 

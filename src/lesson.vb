@@ -151,6 +151,7 @@ Public Class lesson
                 strArray = text.Split(vbNullChar)
                 RichTextBox1.Text = strArray(0)
         End Select
+        reader?.Close()
     End Sub
     Public Sub textcolor() 'ຟັງຊັ່ນ ທີ່ເປັນໃຊ້ໃນການ ແຂວງສີຂອງຄາຣັກຕ້ອງ ແລະ ຜິດ'
 
@@ -765,12 +766,16 @@ Public Class lesson
             defaultkbcolor()
         Else
             ' Input of one character is checked with textcolor, two characters with
-            ' spacialtestchar. Any other length checks nothing, leaves i where it is and only
-            ' refreshes the highlight.
+            ' spacialtestchar while two are still to come. Any other input checks nothing, leaves
+            ' i where it is and only refreshes the highlight.
             If phasalao.Length() = 1 Then
                 textcolor()
-            ElseIf phasalao.Length() = 2 Then
+            ElseIf phasalao.Length() = 2 And i <= str.Length() - 2 Then
                 spacialtestchar(phasalao, i)
+                ' A pair that ends the text finishes the lesson, as the last character does.
+                If i = str.Length() Then
+                    FinishLesson.Show()
+                End If
             End If
             ' The reset must come before kbsaracolor. The other order would wipe the new highlight
             ' along with the old one.

@@ -14,6 +14,10 @@ Public Class lessonstep
         ' Must run before the next line, because Label1 has no text until loadtext fills the
         ' labels from the first line.
         loadtext(getpath)
+        ' An empty file has already closed this form.
+        If IsDisposed Then
+            Exit Sub
+        End If
         strlao = Label1.Text
         ' i is never assigned in this class, so it is 0 and the first slot is highlighted,
         ' matching strlao taken from Label1.
@@ -24,6 +28,9 @@ Public Class lessonstep
         ' Keys must reach TextBox1, where they are checked.
         TextBox1.Focus()
 
+    End Sub
+    Private Sub lessonstep_Disposed(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Disposed
+        stread?.Close()
     End Sub
     ''' <summary>
     ''' Maps a lesson code such as "2.3" to its practice file, relative to the working directory.
@@ -97,9 +104,9 @@ Public Class lessonstep
         End Select
     End Sub
     ''' <summary>
-    ''' Opens the file and shows its first line. The reader stays open in stread because the key
-    ''' handler reads the later lines from it. An empty file sends the user straight back to the
-    ''' lesson menu.
+    ''' Opens the file and shows its first line. The reader stays open in stread until the form is
+    ''' disposed, because the key handler reads the later lines from it. An empty file sends the
+    ''' user straight back to the lesson menu.
     ''' </summary>
     Public Sub loadtext(ByVal textname As String)
         stread = New System.IO.StreamReader(textname)

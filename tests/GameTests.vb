@@ -37,6 +37,21 @@ Public Class GameTests
     End Sub
 
     <Fact>
+    Public Sub FrogTenthTimeoutEndsTheGameAndItStaysOver()
+        OpenGame(Function() Forms.menugame.Label1)
+        Dim kob As game_kob = Forms.game_kob
+        Click(kob.Button1)
+        For second As Integer = 1 To 50
+            Tick(kob.Timer1)
+            If kob.snake_time.Enabled Then Tick(kob.snake_time)
+        Next
+        Assert.True(Forms.GameOver.Visible)
+        Assert.False(kob.Timer1.Enabled)
+        Click(Forms.GameOver.Button1)
+        Assert.True(kob.TextBox1.Enabled)
+    End Sub
+
+    <Fact>
     Public Sub FrogTypedToTheEndShowsTheMistakes()
         OpenGame(Function() Forms.menugame.Label1)
         Dim kob As game_kob = Forms.game_kob
@@ -143,11 +158,16 @@ Public Class GameTests
         Assert.False(car.Timer1.Enabled)
         Click(Forms.GameOver.Button1)
         Click(car.btstart)
+        Type(car.TextBox1, WrongKey)
         Do While car.Label1.Text <> ""
             Type(car.TextBox1, KeysFor(car.Label1.Text))
         Loop
-        Assert.Equal("ຈົບເກມແລ້ວ! (ພິມຜິດ 0 ຄັ້ງ)", Forms.MsgFinishGame.Label1.Text)
+        Assert.Equal("ຈົບເກມແລ້ວ! (ພິມຜິດ 1 ຄັ້ງ)", Forms.MsgFinishGame.Label1.Text)
         Assert.False(car.Timer1.Enabled)
+        Click(Forms.MsgFinishGame.bttok)
+        Click(car.btstart)
+        Type(car.TextBox1, StrDup(18, WrongKey))
+        Assert.False(Forms.GameOver.Visible)
     End Sub
 
     <Fact>

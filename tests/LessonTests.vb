@@ -82,6 +82,17 @@ Public Class LessonTests
     End Sub
 
     <Fact>
+    Public Sub ATextEndingInAPairFinishesOnItsCombinedKey()
+        Dim text As lesson = OpenText("4.7")
+        Dim typed As String = text.RichTextBox1.Text
+        Assert.Equal("ໍ່", typed.Substring(typed.Length - 2))
+        Type(text.RichTextBox1, KeysFor(typed.Substring(0, typed.Length - 2)) & "+")
+        Assert.Equal(Color.Blue, ColorAt(text.RichTextBox1, typed.Length - 1))
+        Assert.True(Forms.FinishLesson.Visible)
+        Type(text.RichTextBox1, "+")
+    End Sub
+
+    <Fact>
     Public Sub FinishLessonOkSelectsTheNextLessonInTheMenu()
         OpenText("2.7")
         Type(Forms.lesson.RichTextBox1, KeysFor(Forms.lesson.RichTextBox1.Text))
