@@ -99,13 +99,13 @@ Public Class game_sea
         With AxShockwaveFlash1
             ' The movie is loaded stopped. btstart_Click starts it with Play.
             .Stop()
-            .Movie = (Application.StartupPath & "\gameship\shipThaitanik.dll")
+            .Movie = Application.StartupPath & "\gameship\shipThaitanik.dll"
         End With
     End Sub
     Public Sub loadflash2()
         With AxShockwaveFlash1
             .Stop()
-            .Movie = (Application.StartupPath & "\gameship\thaitanikOVER.dll")
+            .Movie = Application.StartupPath & "\gameship\thaitanikOVER.dll"
             .Play()
         End With
     End Sub

@@ -23,7 +23,7 @@ Public Class introduction
         ' TreeView1 does not scroll, so every row must fit. 13 nodes x 27 px = 351, within 406;
         ' more than 15 rows would be clipped.
         TreeView1.ExpandAll()
-        formwork = CStr("introduction")
+        formwork = "introduction"
 
         Select Case gethelp
             Case Is = "typing"
@@ -40,7 +40,7 @@ Public Class introduction
     End Sub
 
     Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
-        Dim select_node As String = CStr(e.Node.Text)
+        Dim select_node As String = e.Node.Text
         Call tvwevent(select_node)
 
     End Sub
@@ -56,21 +56,21 @@ Public Class introduction
             Case Is = "ຕັ້ງຄ່າໜ້າຈໍ"
                 RichTextBox1.Clear()
                 Call specialtextbox1()
-                helptitle = CStr("introduction\monitor.txt")
+                helptitle = "introduction\monitor.txt"
                 Call loadhelp(helptitle)
 
 
             Case Is = "ພາສາລາວ"
                 RichTextBox1.Clear()
                 Call specialtextbox1()
-                helptitle = CStr("introduction\phasalao.txt")
+                helptitle = "introduction\phasalao.txt"
                 Call loadhelp(helptitle)
 
 
             Case Is = "ສະຖານທີ່ສຳລັບພິມ"
                 RichTextBox1.Clear()
                 Call regulartextbox1()
-                helptitle = CStr("introduction\placetyping.txt")
+                helptitle = "introduction\placetyping.txt"
                 Call loadhelp(helptitle)
                 PictureBox1.BackgroundImage = My.Resources.sit
 
@@ -78,7 +78,7 @@ Public Class introduction
             Case Is = "ການນັ່ງພິມ"
                 RichTextBox1.Clear()
                 Call regulartextbox1()
-                helptitle = CStr("introduction\sitting.txt")
+                helptitle = "introduction\sitting.txt"
                 Call loadhelp(helptitle)
                 PictureBox1.BackgroundImage = My.Resources.sit
 
@@ -86,7 +86,7 @@ Public Class introduction
             Case Is = "ວາງມືເທິງແຖວຫຼັກ"
                 RichTextBox1.Clear()
                 Call regulartextbox1()
-                helptitle = CStr("introduction\hand_on_homekey.txt")
+                helptitle = "introduction\hand_on_homekey.txt"
                 Call loadhelp(helptitle)
                 PictureBox1.BackgroundImage = My.Resources.hand_on_home
 
@@ -94,7 +94,7 @@ Public Class introduction
             Case Is = "ການພິມເທິງແຖວອື່ນໆ"
                 RichTextBox1.Clear()
                 Call regulartextbox1()
-                helptitle = CStr("introduction\otherkey.txt")
+                helptitle = "introduction\otherkey.txt"
                 Call loadhelp(helptitle)
                 PictureBox1.BackgroundImage = My.Resources.type_otherkey
 
@@ -104,21 +104,21 @@ Public Class introduction
             Case Is = "ເກມກົບ"
                 RichTextBox1.Clear()
                 Call specialtextbox1()
-                helptitle = CStr("introduction\kob.txt")
+                helptitle = "introduction\kob.txt"
                 Call loadhelp(helptitle)
 
 
             Case Is = "ເກມຊ່ວຍຄົນເຈັບ"
                 RichTextBox1.Clear()
                 Call specialtextbox1()
-                helptitle = CStr("introduction\car.txt")
+                helptitle = "introduction\car.txt"
                 Call loadhelp(helptitle)
 
 
             Case Is = "ເກມເຮືອ"
                 RichTextBox1.Clear()
                 Call specialtextbox1()
-                helptitle = CStr("introduction\ship.txt")
+                helptitle = "introduction\ship.txt"
                 Call loadhelp(helptitle)
 
             Case Else
@@ -173,7 +173,7 @@ Public Class introduction
 
     Private Sub lblesson_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles lblesson.Click
         Me.Dispose()
-        numlesson = CStr("1.1")
+        numlesson = "1.1"
         Menutyping.MdiParent = Background
         Menutyping.Show()
     End Sub
@@ -181,28 +181,28 @@ Public Class introduction
     Sub kob_help()
         RichTextBox1.Clear()
         Call specialtextbox1()
-        helptitle = CStr("introduction\kob.txt")
+        helptitle = "introduction\kob.txt"
         Call loadhelp(helptitle)
     End Sub
 
     Sub car_help()
         RichTextBox1.Clear()
         Call specialtextbox1()
-        helptitle = CStr("introduction\car.txt")
+        helptitle = "introduction\car.txt"
         Call loadhelp(helptitle)
     End Sub
 
     Sub sea_help()
         RichTextBox1.Clear()
         Call specialtextbox1()
-        helptitle = CStr("introduction\ship.txt")
+        helptitle = "introduction\ship.txt"
         Call loadhelp(helptitle)
     End Sub
 
     Sub typing_help()
         RichTextBox1.Clear()
         Call regulartextbox1()
-        helptitle = CStr("introduction\hand_on_homekey.txt")
+        helptitle = "introduction\hand_on_homekey.txt"
         Call loadhelp(helptitle)
         PictureBox1.BackgroundImage = My.Resources.hand_on_home
     End Sub

@@ -605,8 +605,8 @@ Public Class lesson
         If i = str.Length() - 1 Then
             kbcolor(str(i))
         ElseIf i <= str.Length() - 2 Then
-            Dim stri As Char = (str(i))
-            Dim strk As Char = (str(i + 1))
+            Dim stri As Char = str(i)
+            Dim strk As Char = str(i + 1)
             If stri = "ິ" And strk = "້" Then
                 btrightsift.BackColor = Color.Orange
                 bty.BackColor = Color.Orange
