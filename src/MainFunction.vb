@@ -5,7 +5,6 @@ Module MainFunction
     ''' whatever the previous call left in it.
     ''' </summary>
     Public Sub converttolao(ByVal do_asc As Integer)
-        Dim ua As Integer
         Select Case do_asc
             Case 32 ' space
                 phasalao = " "

@@ -153,8 +153,7 @@ Public Class game_sea
             ' A pair such as "ໍ່" typed as one key can also end the sentence.
             If i = mystring.Length - 1 Or phasalao = mystring.Substring(i) Then
                 If phasalao = mystring.Substring(i) Then
-                    Dim lbstring2 As New Font(RichTextBox1.Font, FontStyle.Regular)
-                    RichTextBox1.SelectionFont = lbstring2
+                    RichTextBox1.SelectionFont = New Font(RichTextBox1.Font, FontStyle.Regular)
                     ' Searching from i onward colours this position rather than an earlier copy of
                     ' the same character.
                     RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
@@ -198,15 +197,12 @@ Public Class game_sea
 
     End Sub
     Public Sub spacefalse()
-        Dim lbstring As New Font(RichTextBox1.Font, FontStyle.Underline)
         RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
-        RichTextBox1.SelectionFont = lbstring
+        RichTextBox1.SelectionFont = New Font(RichTextBox1.Font, FontStyle.Underline)
     End Sub
     Public Sub changetextcolor()
         If i <= mystring.Length - 1 Then
             If phasalao = mystring(i) Then
-                Dim lbstring As New Font(RichTextBox1.Font, FontStyle.Regular)
-
                 RichTextBox1.Select(RichTextBox1.Find(mystring(i), i, mystring.Length, RichTextBoxFinds.MatchCase), 1)
                 RichTextBox1.SelectionColor = Color.Blue
                 RichTextBox1.DeselectAll()

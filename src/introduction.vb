@@ -40,8 +40,7 @@ Public Class introduction
     End Sub
 
     Private Sub TreeView1_NodeMouseClick(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeNodeMouseClickEventArgs) Handles TreeView1.NodeMouseClick
-        Dim select_node As String = e.Node.Text
-        Call tvwevent(select_node)
+        Call tvwevent(e.Node.Text)
 
     End Sub
 

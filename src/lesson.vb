@@ -158,11 +158,9 @@ Public Class lesson
         ' Once i is past the end nothing is checked. Only the caret and the highlight are
         ' refreshed.
         If i <= str.Length() - 1 Then
-            Dim newFont As Font
             ' phasalao is a string and str(i) a Char, so the Char is compared as a one-character
             ' string.
             If phasalao = str(i) Then
-                newFont = New Font(RichTextBox1.Font, FontStyle.Regular)
                 ' Find returns the index of the matching character. Because str was copied from
                 ' this box and the search starts at i, the index is i itself. Selecting one
                 ' character there (Mono's Find selects nothing) makes SelectionColor colour only
@@ -190,12 +188,10 @@ Public Class lesson
         kbsaracolor()
     End Sub
     Public Sub spacefail()
-        Dim newFont As Font
         ' A colour does not show on a blank, so a missed space is underlined instead. The font is
         ' built from the box's own font so the size and face stay the same.
-        newFont = New Font(RichTextBox1.Font, FontStyle.Underline)
         RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
-        RichTextBox1.SelectionFont = newFont
+        RichTextBox1.SelectionFont = New Font(RichTextBox1.Font, FontStyle.Underline)
     End Sub
     Public Sub kbcolor(ByVal findkblao As Char) 'ທີ່ເປັນໃຊ້ໃນການໄຮໄລຕຄີຂອງຄາຣັກ'
 
@@ -663,11 +659,7 @@ Public Class lesson
     ''' must hold at least two characters.
     ''' </summary>
     Public Function saraummaitoo(ByVal um As String) As String 'ທີ່ເປັນໃຊ້ໃນການກອງວ່າ ຄາຣັກຖກືຖ້ໄມ ເຊັ່ນ ຜົວ'
-        Dim my As Char = um(0)
-        Dim your As Char = um(1)
-        Dim newum As String
-        newum = um(1) + um(0)
-        Return newum
+        Return um(1) + um(0)
     End Function
     Public Sub spacialtestchar(ByVal getstring As String, ByVal positionchar As Integer)
         ' The two characters are swapped so the input is in the same order as the lesson text
@@ -675,11 +667,9 @@ Public Class lesson
         If getstring = "້ຳ" Then
             getstring = saraummaitoo(getstring)
         End If
-        Dim ttt As String
         ' Needs i + 1 to be a valid index into str, so at least two characters must still be
         ' expected.
-        ttt = str(i) + str(i + 1)
-        If getstring = ttt Then
+        If getstring = str(i) + str(i + 1) Then
             RichTextBox1.Select(RichTextBox1.Find(str(i), i, str.Length, RichTextBoxFinds.MatchCase), 1)
             RichTextBox1.SelectionColor = Color.Blue
             RichTextBox1.Select(RichTextBox1.Find(str(i + 1), i + 1, str.Length, RichTextBoxFinds.MatchCase), 1)

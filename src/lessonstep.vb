@@ -127,8 +127,7 @@ Public Class lessonstep
     Public Sub getchartolb(ByVal sl As String)
 
         For j As Integer = 0 To sl.Length - 1 Step 1
-            Dim keyascii As Integer = Asc(sl(j))
-            converttolao(keyascii)
+            converttolao(Asc(sl(j)))
             Dim chartolao = phasalao
             Select Case j
                 Case 0
@@ -711,8 +710,7 @@ Public Class lessonstep
     ''' </summary>
     Public Function sentenceinlao(ByVal strl As String) As String
         For i As Integer = 0 To strl.Length - 1 Step 1
-            Dim keyasciis As Integer = Asc(strl(i))
-            converttolao(keyasciis)
+            converttolao(Asc(strl(i)))
             sentenceinlao += phasalao
         Next
 
