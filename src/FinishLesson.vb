@@ -59,7 +59,6 @@ Public Class FinishLesson
                 Menutyping.ListBox1.Items.Clear()
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່1.1 ພິມແຖວຫຼັກ")
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່1.2 ພິມແຖວຫຼັກ + Shift")
-                Exit Select
             Case 2
                 Menutyping.ListBox1.Items.Clear()
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່2.1 ພິມ ພ + ນ")
@@ -69,7 +68,6 @@ Public Class FinishLesson
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່2.5 ພິມ ໄx + ບ")
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່2.6 ພິມ xົ + ລ")
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່2.7 ພິມແຖວທີ່ສອງ+Shift")
-                Exit Select
             Case 3
                 Menutyping.ListBox1.Items.Clear()
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່3.1 ພິມ xຶ + ມ")
@@ -78,7 +76,6 @@ Public Class FinishLesson
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່3.4 ພິມ ຜ + ປ")
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່3.5 ພິມ xື + ທ")
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່3.6 ພິມແຖວທີ່ສາມ+Shift")
-                Exit Select
             Case 4
                 Menutyping.ListBox1.Items.Clear()
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່4.1 ພິມ ຖ +ຈ")
@@ -88,7 +85,6 @@ Public Class FinishLesson
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່4.5 ພິມ ຟ + ຊ")
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່4.6 ພິມ ຢ + xໍ")
                 Menutyping.ListBox1.Items.Add("ບົດຮຽນທີ່4.7 ພິມແຖວທີ່ສີ່ + Shift")
-                Exit Select
         End Select
     End Sub
     ''' <summary>

@@ -113,10 +113,7 @@ Public Class game_car
             End If
             If cartext = "" Then
                 gamefinish()
-            Else
             End If
-
-        Else
         End If
     End Sub
     Private Sub Label1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Label1.TextChanged

@@ -18,21 +18,21 @@ Public Class game_kob
         ' Resetting the pool first keeps each call from sampling the previous shuffle and growing
         ' the string.
         kobtext = "ກແຂຶຄືງ$ຈ)ສ(ຊັຍເດ້ຕ່ຖ!ທ?ນ%ບົປໄຜຳຝະພາຟິມີຢຽລ-ວ/ຫຼ1ກູ2ຂຸ3ໂ4ຄ5ງ6ອໍ7ຮ8ຣໜ9ໝໆ"
-        Dim strfirst, strstrstr As String
+        Dim strfirst, txtstr As String
         Dim i, j As Integer
         Dim rndx As New Random
         strfirst = strbegin(rndx.Next(0, strbegin.Length))
-        strstrstr = kobtext(rndx.Next(0, kobtext.Length))
+        txtstr = kobtext(rndx.Next(0, kobtext.Length))
         For i = 0 To strbegin.Length - 2
             strfirst = strfirst & strbegin(rndx.Next(0, strbegin.Length))
         Next
         For j = 0 To kobtext.Length - 2
-            strstrstr = strstrstr & kobtext(rndx.Next(0, kobtext.Length))
+            txtstr = txtstr & kobtext(rndx.Next(0, kobtext.Length))
         Next
         kobtext = ""
         ' Length is strbegin.Length plus the pool length. For example, pools of 30 and 70
         ' characters give 100, and the first 30 come only from strbegin.
-        kobtext = strfirst & strstrstr
+        kobtext = strfirst & txtstr
 
     End Sub
     Sub getchartolb1()
